@@ -12,6 +12,13 @@ Public Class Form7
         AddHandler Me.MouseDown, AddressOf Form1_MouseDown
     End Sub
 
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If (e.Button = MouseButtons.Left) Then
+            mouseOffset = New Point(-e.X, -e.Y)
+            isMouseDown = True
+        End If
+    End Sub
+
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If (isMouseDown) Then
             Dim mousePos As Point = Control.MousePosition
